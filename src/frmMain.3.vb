@@ -537,8 +537,8 @@ Partial Public Class frmMain
             txtFile.Text = ofd.FileName
             ' FileIt files sFileName, not the text box contents.
             sFileName = ofd.FileName
-            ' "C:\Docs\a.pdf" gives "C:\Docs". This assumes the chosen path contains a backslash.
-            sLastFolder = ofd.FileName.Substring(0, ofd.FileName.LastIndexOf("\"))
+            ' "C:\Docs\a.pdf" gives "C:\Docs", split on the machine's path separator.
+            sLastFolder = ofd.FileName.Substring(0, ofd.FileName.LastIndexOf(Path.DirectorySeparatorChar))
             txtTitle.Focus()
 
         End If

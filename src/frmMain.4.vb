@@ -489,7 +489,7 @@ Partial Public Class frmMain
             Select Case cboTitle.SelectedIndex
                 Case 0
                     s = Path.GetDirectoryName(sWordOrig)
-                    s = s.Substring(s.LastIndexOf("\") + 1) & "\" & Path.GetFileName(sWordOrig)
+                    s = s.Substring(s.LastIndexOf(Path.DirectorySeparatorChar) + 1) & "\" & Path.GetFileName(sWordOrig)
                 Case 1
                     s = Path.GetFileName(sWordOrig)
                 Case 2

@@ -86,7 +86,7 @@ Partial Public Class frmMain
                     If File.Exists(sFile) Then
                         ' Keeps only the name, so C:\Docs\a.pdf is copied as <chosen
                         ' folder>\a.pdf.
-                        sFile = sFile.Substring(sFile.LastIndexOf("\") + 1)
+                        sFile = sFile.Substring(sFile.LastIndexOf(Path.DirectorySeparatorChar) + 1)
                         sFile = FBD.SelectedPath & "\" & sFile
                         ' When the target exists and the user declines, File.Copy below is called
                         ' without overwrite and throws. The Catch skips that file and it is not
@@ -210,7 +210,7 @@ Partial Public Class frmMain
                     Select Case cboTitle.SelectedIndex
                         Case 0
                             sTitle = Path.GetDirectoryName(foundfile)
-                            sTitle = sTitle.Substring(sTitle.LastIndexOf("\") + 1) & "\" & Path.GetFileName(foundfile)
+                            sTitle = sTitle.Substring(sTitle.LastIndexOf(Path.DirectorySeparatorChar) + 1) & "\" & Path.GetFileName(foundfile)
                         Case 1
                             sTitle = Path.GetFileName(foundfile)
                         Case 2
@@ -693,6 +693,7 @@ Partial Public Class frmMain
         sFile = sFile.Replace("-", " ")
         sFile = sFile.Replace(".", " ")
         sFile = sFile.Replace("\", " ")
+        sFile = sFile.Replace("/", " ")
         Return sFile
     End Function
     Public Sub AlertMsg(ByVal sMsg As String)
