@@ -130,6 +130,17 @@ Partial Public Class frmMain
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Hands the theme cboThemes shows to ChangeMetroThemeExecuted as a ButtonItem, the order of
+    ''' cboThemes being that of GetAllPredefinedThemes.
+    ''' </summary>
+    Private Sub cboThemes_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboThemes.SelectedIndexChanged, PictureBox2.Click
+        If cboThemes.SelectedIndex = -1 Then Exit Sub
+        Dim itm As ButtonItem = New ButtonItem(cboThemes.Text, cboThemes.Text)
+        itm.CommandParameter = MetroColorGeneratorParameters.GetAllPredefinedThemes()(cboThemes.SelectedIndex)
+        ChangeMetroThemeExecuted(itm, e)
+    End Sub
+
     Private Sub cmdBackUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBackup.ButtonCustom2Click
         Dim bSaved As Boolean = True
         Dim sDest As String

@@ -440,7 +440,7 @@ Partial Public Class frmMain
         Return s & "|" & s
     End Function
 
-    Private Sub txtWord_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtWord_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtKWord1.KeyUp
         If e.KeyCode = Keys.Enter Then
             FindDocsFind(Nothing, Nothing)
             ' Marking the key handled stops the Enter key being processed further after the search
@@ -571,6 +571,13 @@ Partial Public Class frmMain
             Me.Refresh()
             Wait(100)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The Cancel buttons of the Working panels; the loops read bCancelAuto between rows.
+    ''' </summary>
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindCancel.Click, btnFileCancel.Click
+        bCancelAuto = True
     End Sub
 
     Private Sub txtFolder_ButtonCustomClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFolder.ButtonCustomClick
