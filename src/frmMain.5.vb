@@ -74,6 +74,7 @@ Partial Public Class frmMain
         Dim sFile As String = ""
         Dim i As Integer = 0
         If FBD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        bCancelAuto = False
         ProgBar.Maximum = DataGrid.SelectedRows.Count
         ProgBar.Value = 0
         ProgBar.Visible = True
@@ -162,6 +163,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Looper(ByVal sFolder As String, Optional ByVal bSubs As Boolean = False)
         iLoopCount = 0
+        bCancelAuto = False
         FindAllFiles(sFolder, True)
         RunQuery(sFileSQL, fdv, True)
         InfoBox("Finished - " & iLoopCount.ToString & " Files added.")

@@ -179,6 +179,47 @@ Public Class FindTests
     End Sub
 
     <Fact>
+    Public Sub AfterACancelCopyAndAutoFilingWithSubFoldersRunWhole()
+        Ui(Sub()
+               For i As Integer = 1 To 60
+                   Seed("Doc " & i, Path.Combine(Dir, i & ".txt"), "MANY")
+               Next
+               Find("MANY")
+               oMain.DataGrid.SelectAll()
+               Answers.Enqueue(True)
+               CancelWork = True
+               oMain.cmdDelete.PerformClick()
+
+               ' Each run follows a cancel of its own, since each clears the flag.
+               Seed("A", MakeFile("a.pdf"), "COPY")
+               Seed("B", MakeFile("b.pdf"), "COPY")
+               Dim sTo As String = Path.Combine(Dir, "to")
+               Directory.CreateDirectory(sTo)
+               Find("COPY")
+               oMain.DataGrid.SelectAll()
+               Answers.Enqueue(sTo)
+               oMain.cmdCopy.PerformClick()
+               Assert.Contains("2 files copied.", Shown)
+               Assert.Equal(2, Directory.GetFiles(sTo).Length)
+
+               For i As Integer = 1 To 60
+                   MakeFile("Many/" & i & ".txt")
+               Next
+               oMain.TC.SelectedTab = oMain.tabFile
+               oMain.txtFolder.Text = Path.Combine(Dir, "Many")
+               CancelWork = True
+               oMain.cmdAutoFile.PerformClick()
+               MakeFile("Tree/t.txt")
+               MakeFile("Tree/Sub/s.txt")
+               oMain.txtFolder.Text = Path.Combine(Dir, "Tree")
+               oMain.chkSubs.Checked = True
+               oMain.cmdAutoFile.PerformClick()
+               Assert.Equal("Finished - 2 Files added.", Shown.Last())
+               Assert.False(oMain.PanelWorking.Visible)
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OpenAndDetailsOfAMissingFileSayItIsNotFound()
         Ui(Sub()
                Dim sFile As String = Path.Combine(Dir, "gone.txt")
