@@ -391,7 +391,7 @@ Partial Public Class frmMain
             End With
 
             Saved()
-            iCurrentRow = DataGrid.CurrentRow.Index
+            iCurrentRow = dv.Item(DataGrid.CurrentRow.Index)("DocumentUID")
             RunQuery(sSQL, dv, True)
         End If
     End Sub

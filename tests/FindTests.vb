@@ -250,13 +250,17 @@ Public Class FindTests
     <Fact>
     Public Sub ReplacePointsTheDocumentAtAnotherFile()
         Ui(Sub()
-               Dim id As Long = Seed("Doc", MakeFile("old.txt"), "DOC")
+               Seed("Doc A", MakeFile("a.txt"), "DOC")
+               Dim id As Long = Seed("Doc B", MakeFile("old.txt"), "DOC")
+               Seed("Doc C", MakeFile("c.txt"), "DOC")
                Dim sNew As String = MakeFile("new.txt")
                Find("DOC")
-               SelectRow(oMain.DataGrid, "Doc")
+               SelectRow(oMain.DataGrid, "Doc B")
                Answers.Enqueue(sNew)
                oMain.cmdReplace.PerformClick()
                Assert.Equal(FixFileName(sNew, True), Scalar("SELECT Filename FROM Documents WHERE DocumentUID=" & id))
+               Assert.Equal("Doc B", oMain.DataGrid.CurrentRow.Cells(0).Value)
+               Assert.Equal("Doc B", oMain.txtFindTitle.Text)
            End Sub)
     End Sub
 
