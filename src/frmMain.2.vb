@@ -105,6 +105,7 @@ Partial Public Class frmMain
         End With
 
         LoadFolders()
+        cboTitle.SelectedIndex = 0
 
         If radStartUp.Checked Then
             Timer1.Enabled = True

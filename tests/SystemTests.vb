@@ -112,6 +112,8 @@ Public Class SystemTests
                cnl.Close()
                Start()
                Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM Documents"))
+               ' Both updates ran with the File tab never shown: titles are folder and file name.
+               Assert.Equal({"A\a.txt", "A\b.txt"}, Find("*.*"))
            End Sub)
     End Sub
 
