@@ -117,7 +117,15 @@ Namespace DevComponents.DotNetBar
         ''' <summary>Gives a form the theme's canvas and repaints it and all its controls.</summary>
         Public Sub Apply(ByVal f As Form)
             If TypeOf f Is Metro.MetroForm Then f.BackColor = Canvas
-            f.Invalidate(True)
+            Repaint(f)
+        End Sub
+
+        ''' <summary>Invalidates c and every control under it; Mono's Invalidate(True) reaches only the first level.</summary>
+        Private Sub Repaint(ByVal c As Control)
+            c.Invalidate()
+            For Each child As Control In c.Controls
+                Repaint(child)
+            Next
         End Sub
 
         ''' <summary>Fills r with a vertical blend from top to bottom colour.</summary>
