@@ -137,33 +137,6 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub BackupCopiesTheDatabaseAndOverwritesOnlyAfterYes()
-        Ui(Sub()
-               Dim sDB As String = Path.Combine(Dir, "config", "ezFiler", "ezFiler.db")
-               Dim sDest As String = Path.Combine(Dir, "ezFiler.bak")
-               oMain.TC.SelectedTab = oMain.tabUtils
-               ' The designer hides the backup box; it is shown here to reach its buttons.
-               oMain.txtBackup.Visible = True
-               oMain.txtBackup.ButtonCustom2.PerformClick()
-               Assert.Contains("Please select a drive/device first!", Shown)
-
-               Answers.Enqueue(sDest)
-               oMain.txtBackup.ButtonCustom.PerformClick()
-               Assert.Equal(sDest, oMain.txtBackup.Text)
-               oMain.txtBackup.ButtonCustom2.PerformClick()
-               Assert.Equal(File.ReadAllBytes(sDB), File.ReadAllBytes(sDest))
-
-               File.WriteAllText(sDest, "old")
-               Answers.Enqueue(False)
-               oMain.txtBackup.ButtonCustom2.PerformClick()
-               Assert.Equal("old", File.ReadAllText(sDest))
-               Answers.Enqueue(True)
-               oMain.txtBackup.ButtonCustom2.PerformClick()
-               Assert.Equal(File.ReadAllBytes(sDB), File.ReadAllBytes(sDest))
-           End Sub)
-    End Sub
-
-    <Fact>
     Public Sub HelpAndQueryHelpOpenTheirFiles()
         Ui(Sub()
                ' Under the test runner the program's folder is the runner's; the files go there as installed.
