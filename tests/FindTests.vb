@@ -163,17 +163,22 @@ Public Class FindTests
            End Sub)
     End Sub
 
+    ''' <summary>Deletes 60 found documents and presses Cancel on the Working panel.</summary>
+    Private Sub DeleteManyAndCancel()
+        For i As Integer = 1 To 60
+            Seed("Doc " & i, Path.Combine(Dir, i & ".txt"), "MANY")
+        Next
+        Find("MANY")
+        oMain.DataGrid.SelectAll()
+        Answers.Enqueue(True)
+        CancelWork = True
+        oMain.cmdDelete.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub CancelStopsDeletingEarly()
         Ui(Sub()
-               For i As Integer = 1 To 60
-                   Seed("Doc " & i, Path.Combine(Dir, i & ".txt"), "MANY")
-               Next
-               Find("MANY")
-               oMain.DataGrid.SelectAll()
-               Answers.Enqueue(True)
-               CancelWork = True
-               oMain.cmdDelete.PerformClick()
+               DeleteManyAndCancel()
                Assert.InRange(CLng(Scalar("SELECT COUNT(*) FROM Documents")), 1L, 59L)
            End Sub)
     End Sub
@@ -181,24 +186,10 @@ Public Class FindTests
     <Fact>
     Public Sub AfterACancelCopyAndAutoFilingWithSubFoldersRunWhole()
         Ui(Sub()
-               For i As Integer = 1 To 60
-                   Seed("Doc " & i, Path.Combine(Dir, i & ".txt"), "MANY")
-               Next
-               Find("MANY")
-               oMain.DataGrid.SelectAll()
-               Answers.Enqueue(True)
-               CancelWork = True
-               oMain.cmdDelete.PerformClick()
+               DeleteManyAndCancel()
 
                ' Each run follows a cancel of its own, since each clears the flag.
-               Seed("A", MakeFile("a.pdf"), "COPY")
-               Seed("B", MakeFile("b.pdf"), "COPY")
-               Dim sTo As String = Path.Combine(Dir, "to")
-               Directory.CreateDirectory(sTo)
-               Find("COPY")
-               oMain.DataGrid.SelectAll()
-               Answers.Enqueue(sTo)
-               oMain.cmdCopy.PerformClick()
+               Dim sTo As String = CopyTwo()
                Assert.Contains("2 files copied.", Shown)
                Assert.Equal(2, Directory.GetFiles(sTo).Length)
 
@@ -264,17 +255,23 @@ Public Class FindTests
            End Sub)
     End Sub
 
+    ''' <summary>Finds a.pdf and sub/b.pdf and copies both into a new folder, which it gives.</summary>
+    Private Function CopyTwo() As String
+        Seed("A", MakeFile("a.pdf", "aaa"), "COPY")
+        Seed("B", MakeFile("sub/b.pdf", "bbb"), "COPY")
+        Dim sTo As String = Path.Combine(Dir, "to")
+        Directory.CreateDirectory(sTo)
+        Find("COPY")
+        oMain.DataGrid.SelectAll()
+        Answers.Enqueue(sTo)
+        oMain.cmdCopy.PerformClick()
+        Return sTo
+    End Function
+
     <Fact>
     Public Sub CopyCopiesTheSelectedFilesIntoAFolder()
         Ui(Sub()
-               Seed("A", MakeFile("a.pdf", "aaa"), "COPY")
-               Seed("B", MakeFile("sub/b.pdf", "bbb"), "COPY")
-               Dim sTo As String = Path.Combine(Dir, "to")
-               Directory.CreateDirectory(sTo)
-               Find("COPY")
-               oMain.DataGrid.SelectAll()
-               Answers.Enqueue(sTo)
-               oMain.cmdCopy.PerformClick()
+               Dim sTo As String = CopyTwo()
                Assert.Equal("aaa", File.ReadAllText(Path.Combine(sTo, "a.pdf")))
                Assert.Equal("bbb", File.ReadAllText(Path.Combine(sTo, "b.pdf")))
                Assert.Contains("2 files copied.", Shown)
