@@ -257,8 +257,7 @@ Partial Public Class frmMain
                     txtKWord1.Text = txtKWord1.Text.Replace("+", "")
                     If txtKWord1.Text.Trim.Substring(0, 1) = "-" Then
                         sSQL = sSQLBase & " WHERE DocumentUID NOT IN"
-                        ' This removes every hyphen in the word, not only the leading one.
-                        txtKWord1.Text = txtKWord1.Text.Replace("-", "")
+                        txtKWord1.Text = txtKWord1.Text.Trim.Substring(1)
                     Else
                         sSQL = sSQLBase & " WHERE DocumentUID In"
                     End If
@@ -280,9 +279,16 @@ Partial Public Class frmMain
                 If txtKWord2.Text.Trim <> "" Then
                     '****SECOND WORD
                     If AndOr1.SelectedItem.ToString = "OR" Then
-                        ' An OR term widens the WHERE of the open subquery. AND and NOT close it
-                        ' and intersect with, or exclude, a new subquery.
-                        If chkSoundsLike.Checked Then
+                        ' An OR term widens the WHERE of the open subquery, or, when that is term 1's
+                        ' NOT IN list, closes it and ORs a separate IN, as term 4 does. AND and NOT
+                        ' close it and intersect with, or exclude, a new subquery.
+                        If sSQL.EndsWith("NOT IN") Then
+                            If chkSoundsLike.Checked Then
+                                sSQLKeyWord = sSQLKeyWord & ") OR DocumentUID IN (SELECT DocumentUID FROM KeyWords WHERE SOUNDEX(Word) = Soundex('" & txtKWord2.Text.Trim.Replace("'", "''") & "') "
+                            Else
+                                sSQLKeyWord = sSQLKeyWord & ") OR DocumentUID IN (SELECT DocumentUID FROM KeyWords WHERE WORD='" & txtKWord2.Text.Trim.Replace("'", "''") & "' "
+                            End If
+                        ElseIf chkSoundsLike.Checked Then
                             sSQLKeyWord = sSQLKeyWord & " OR  SOUNDEX(Word) = Soundex('" & txtKWord2.Text.Trim.Replace("'", "''") & "') "
                         Else
                             sSQLKeyWord = sSQLKeyWord & " OR Word='" & txtKWord2.Text.Trim.Replace("'", "''") & "' "
@@ -317,7 +323,15 @@ Partial Public Class frmMain
                             sSQLKeyWord = sSQLKeyWord & "(SELECT DocumentUID FROM KeyWords WHERE WORD ='" & txtKWord3.Text.Trim.Replace("'", "''") & "' "
                         End If
                     Else
-                        If chkSoundsLike.Checked Then
+                        ' After a NOT second term the open subquery is a NOT IN list: it is closed
+                        ' and a separate IN ORed, as term 4 does.
+                        If AndOr1.SelectedItem.ToString = "NOT" Then
+                            If chkSoundsLike.Checked Then
+                                sSQLKeyWord = sSQLKeyWord & ") OR DocumentUID IN (SELECT DocumentUID FROM KeyWords WHERE SOUNDEX(Word) = Soundex('" & txtKWord3.Text.Trim.Replace("'", "''") & "') "
+                            Else
+                                sSQLKeyWord = sSQLKeyWord & ") OR DocumentUID IN (SELECT DocumentUID FROM KeyWords WHERE WORD='" & txtKWord3.Text.Trim.Replace("'", "''") & "' "
+                            End If
+                        ElseIf chkSoundsLike.Checked Then
                             sSQLKeyWord = sSQLKeyWord & " OR SOUNDEX(Word) = Soundex('" & txtKWord3.Text.Trim.Replace("'", "''") & "') "
                         Else
                             sSQLKeyWord = sSQLKeyWord & " OR  WORD ='" & txtKWord3.Text.Trim.Replace("'", "''") & "' "
@@ -420,15 +434,20 @@ Partial Public Class frmMain
         sText = sText.Replace(" NOT ", " -")
         ' Example: "tax NOT invoice" becomes "tax,NOT,invoice", then "tax,-,invoice" here, then
         ' "tax,-invoice" below.
-        sText = sText.Replace(",NOT", ",-")
-        sText = sText.Replace("NOT,", "-")
+        sText = sText.Replace(",NOT,", ",-,")
+        If sText.StartsWith("NOT,") Then sText = "-" & sText.Substring(4)
         sText = sText.Replace(",+,", ",+")
         sText = sText.Replace("+,", ",+")
         sText = sText.Replace(",-,", ",-")
         sText = sText.Replace("++", "+")
         sText = sText.Replace("--", "-")
         sText = sText.Replace("=", "")
-        sText = sText.Replace(",,", ",")
+        ' Dropped characters can leave separators side by side or at either end; none may leave an
+        ' empty term.
+        Do While sText.IndexOf(",,") <> -1
+            sText = sText.Replace(",,", ",")
+        Loop
+        sText = sText.Trim(","c)
 
         ' Only the first four terms are used. Any further ones are split off but skipped by the
         ' loop.

@@ -20,6 +20,9 @@ Public Class RuleTests
                Assert.Equal({"Tax rent"}, Find("SMITH TAX INVOICE +RENT"))
                ' NOT in the third term and OR in the fourth: (TAX OR RENT) NOT INVOICE, OR SMITH.
                Assert.Equal({"Rent", "Smith", "Tax", "Tax rent"}, Find("TAX RENT -INVOICE SMITH"))
+               ' A plain word after a NOT term, second or first, is ORed, not excluded too.
+               Assert.Equal({"Rent", "Tax", "Tax rent"}, Find("TAX -INVOICE RENT"))
+               Assert.Equal({"Invoice", "Rent", "Smith", "Tax rent"}, Find("-TAX RENT"))
                oMain.chkSoundsLike.Checked = True
                Assert.Equal({"Tax rent"}, Find("TACKS +RENT"))
                Assert.Equal({"Both", "Tax"}, Find("TACKS -RENT"))
@@ -34,6 +37,8 @@ Public Class RuleTests
                Assert.Equal({"Tax"}, Find("(""TAX"")="))
                Assert.Equal({"Tax"}, Find("A B C TAX FIFTH"))
                Assert.Equal("TAX", oMain.txtKWord4.Text)
+               ' What is dropped leaves no empty term, between words or at the end.
+               Assert.Equal({"Tax"}, Find("TAX ( ) ="))
            End Sub)
     End Sub
 
