@@ -245,7 +245,8 @@ Partial Public Class frmMain
         If YesNo(sMsg, False) Then 'NO NOT DELETE FILE!!!!!!!!!!!
             bCancelAuto = False
             ProgBar.Minimum = 0
-            ProgBar.Maximum = DataGrid.SelectedRows.Count - 1
+            ProgBar.Maximum = DataGrid.SelectedRows.Count
+            ProgBar.Value = 0
             ProgBar.Visible = True
             Bar1.Refresh()
             Working(True, False)
@@ -275,7 +276,7 @@ Partial Public Class frmMain
                 ' Lets the UI process a cancel click, which sets bCancelAuto, between rows.
                 Application.DoEvents()
                 If bCancelAuto Then Exit For
-                ProgBar.Value += 1
+                If RowX.Selected Then ProgBar.Value += 1
             Next
             Working(False, False)
             ' Runs before the requery so an emptied database also resets the counter and the

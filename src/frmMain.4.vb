@@ -208,7 +208,7 @@ Partial Public Class frmMain
                 If bCancelAuto Then
                     Exit For
                 End If
-                ProgBar.Value += 1
+                If r.Selected Then ProgBar.Value += 1
             Next
             ProgBar.Visible = False
             Working(False, True)
@@ -477,7 +477,7 @@ Partial Public Class frmMain
 
         Working(True, True)
         ProgBar.Minimum = 0
-        ProgBar.Maximum = fa.Length - 1
+        ProgBar.Maximum = fa.Length
         ProgBar.Value = 0
         ProgBar.Visible = True
         Bar1.Refresh()

@@ -106,7 +106,7 @@ Partial Public Class frmMain
             ' Lets the cancel click and the progress bar update before bCancelAuto is read.
             Application.DoEvents()
             If bCancelAuto Then Exit For
-            ProgBar.Value += 1
+            If row.Selected Then ProgBar.Value += 1
         Next
         ProgBar.Visible = False
         Working(False, False)
@@ -184,9 +184,13 @@ Partial Public Class frmMain
         Dim newName As String
         Dim count As Integer
         ' Counts every file below the start folder to size the progress bar; only newly added
-        ' files move it.
-        count = System.IO.Directory.GetFiles(currentdir, "*.*", SearchOption.AllDirectories).Length
-        ProgBar.Maximum = count - 1
+        ' files move it. A folder below that can't be read leaves the count at 0; the walk
+        ' reports it.
+        Try
+            count = System.IO.Directory.GetFiles(currentdir, "*.*", SearchOption.AllDirectories).Length
+        Catch ex As UnauthorizedAccessException
+        End Try
+        ProgBar.Maximum = count
         ProgBar.Minimum = 0
         ProgBar.Value = 0
         ProgBar.Visible = True
@@ -259,7 +263,9 @@ Partial Public Class frmMain
                             Next
 
                             iLoopCount += 1
-                            ProgBar.Value = iLoopCount
+                            ' Counts this folder's files from the 0 set above, within the bar even
+                            ' when the count above is 0.
+                            ProgBar.Value = Math.Min(ProgBar.Value + 1, ProgBar.Maximum)
                             Application.DoEvents()
                         End If
                     Catch ex As Exception

@@ -47,6 +47,7 @@ Public Class FileTests
                oMain.cmdAutoFile.PerformClick()
                Assert.Equal("Finished - 1 Files added.", Shown.Last())
                Assert.Equal({"Tax\invoice-2019.pdf"}, Titles(oMain.FileDataGrid))
+               Assert.Equal({1, 1}, {oMain.ProgBar.Value, oMain.ProgBar.Maximum})
 
                oMain.chkSubs.Checked = True
                oMain.cboTitle.SelectedIndex = 1
@@ -131,7 +132,14 @@ Public Class FileTests
         Ui(Sub()
                Dim sFile As String = MakeFile("a.txt")
                Seed("A", sFile, "A")
+               Seed("B", MakeFile("b.txt"), "B")
                OpenFileTab()
+               ' One row of two: the bar counts the selected rows only.
+               SelectRow(oMain.FileDataGrid, "B")
+               Answers.Enqueue(True)
+               oMain.cmdFileDelete.PerformClick()
+               Assert.Equal({"A"}, Titles(oMain.FileDataGrid))
+               Assert.Equal({1, 1}, {oMain.ProgBar.Value, oMain.ProgBar.Maximum})
                oMain.FileDataGrid.SelectAll()
                Answers.Enqueue(True)
                oMain.cmdFileDelete.PerformClick()

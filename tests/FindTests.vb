@@ -151,6 +151,12 @@ Public Class FindTests
                Seed("A", sFile, "ONE")
                Seed("B", MakeFile("b.txt"), "ONE")
                Find("ONE")
+               ' One row of two: the bar counts the selected rows only.
+               SelectRow(oMain.DataGrid, "B")
+               Answers.Enqueue(True)
+               oMain.cmdDelete.PerformClick()
+               Assert.Equal({"A"}, Titles(oMain.DataGrid))
+               Assert.Equal({1, 1}, {oMain.ProgBar.Value, oMain.ProgBar.Maximum})
                For Each r As DataGridViewRow In oMain.DataGrid.Rows
                    r.Selected = True
                Next
@@ -275,6 +281,15 @@ Public Class FindTests
                Assert.Equal("aaa", File.ReadAllText(Path.Combine(sTo, "a.pdf")))
                Assert.Equal("bbb", File.ReadAllText(Path.Combine(sTo, "b.pdf")))
                Assert.Contains("2 files copied.", Shown)
+
+               ' One row of two: the bar counts the selected rows only.
+               SelectRow(oMain.DataGrid, "B")
+               Dim sOne As String = Path.Combine(Dir, "one")
+               Directory.CreateDirectory(sOne)
+               Answers.Enqueue(sOne)
+               oMain.cmdCopy.PerformClick()
+               Assert.Equal({Path.Combine(sOne, "b.pdf")}, Directory.GetFiles(sOne))
+               Assert.Equal({1, 1}, {oMain.ProgBar.Value, oMain.ProgBar.Maximum})
            End Sub)
     End Sub
 

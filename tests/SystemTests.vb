@@ -81,13 +81,20 @@ Public Class SystemTests
                oMain.cmdAddFolder.PerformClick()
                Assert.Contains("Folder is already in list!", Shown)
                Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM AutoFolders"))
+               oMain.FBD = New FolderBrowserDialog
+               Answers.Enqueue(Path.GetDirectoryName(MakeFile("B/b.txt")))
+               oMain.cmdAddFolder.PerformClick()
 
                oMain.cmdUpdateNow.PerformClick()
-               Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM Documents"))
-               Assert.Contains("Finished - 2 Files added.", Shown)
+               Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM Documents"))
+               Assert.Contains("Finished - 3 Files added.", Shown)
+               ' The bar of the last folder, B, counts its own one file.
+               Assert.Equal({1, 1}, {oMain.ProgBar.Value, oMain.ProgBar.Maximum})
 
-               Answers.Enqueue(True)
-               oMain.cmdDeleteFolder.PerformClick()
+               For i As Integer = 1 To 2
+                   Answers.Enqueue(True)
+                   oMain.cmdDeleteFolder.PerformClick()
+               Next
                Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM AutoFolders"))
                Assert.False(oMain.cmdUpdateNow.Enabled)
            End Sub)

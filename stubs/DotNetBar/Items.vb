@@ -129,8 +129,7 @@ Namespace DevComponents.DotNetBar
     End Class
 
     ''' <summary>
-    ''' A progress bar on a Bar. Value is kept as given, past Maximum too, and drawn clamped to
-    ''' Minimum..Maximum, since ezFiler's loops step one past the end.
+    ''' A progress bar on a Bar. Value is kept as given and drawn clamped to Minimum..Maximum.
     ''' </summary>
     Public Class ProgressBarItem
         Inherits BaseItem
