@@ -207,7 +207,7 @@ Partial Public Class frmMain
 
                 For Each foundfile In My.Computer.FileSystem.GetFiles(currentdir, FileIO.SearchOption.SearchTopLevelOnly, "*.*")
                     Application.DoEvents()
-                    If bCancelAuto Then Exit Sub
+                    If bCancelAuto Then Exit While
                     ' "report.final.pdf" gives "PDF"; a file with no extension gives an empty
                     ' type.
                     sExt = Path.GetExtension(foundfile).ToUpper.Replace(".", "")

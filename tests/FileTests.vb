@@ -80,6 +80,13 @@ Public Class FileTests
                CancelWork = True
                oMain.cmdAutoFile.PerformClick()
                Assert.InRange(CLng(Scalar("SELECT COUNT(*) FROM Documents")), 1L, 59L)
+
+               ' With sub-folders, a cancel puts the Working panel and the bar away too.
+               oMain.chkSubs.Checked = True
+               CancelWork = True
+               oMain.cmdAutoFile.PerformClick()
+               Assert.False(oMain.PanelWorking.Visible)
+               Assert.False(oMain.ProgBar.Visible)
            End Sub)
     End Sub
 
