@@ -189,7 +189,7 @@ Partial Public Class frmMain
 
         With dlg
             .FileName = "ezFiler.bak"
-            .ShowDialog()
+            If .ShowDialog() = DialogResult.Cancel Then Exit Sub
         End With
 
         txtBackup.Text = dlg.FileName

@@ -430,8 +430,8 @@ Partial Public Class frmMain
             sLastFolder = ofd.FileName.Substring(0, ofd.FileName.LastIndexOf("\"))
             Try
                 ' File.Copy without overwrite throws on an existing target, so the old file is
-                ' deleted first.
-                If IO.File.Exists(ofd.FileName) Then
+                ' deleted first, unless it is the document itself: that copy fails and says so.
+                If IO.File.Exists(ofd.FileName) AndAlso StrComp(ofd.FileName, sFile, CompareMethod.Text) <> 0 Then
                     IO.File.Delete(ofd.FileName)
                 End If
                 IO.File.Copy(sFile, ofd.FileName)

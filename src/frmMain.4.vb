@@ -356,7 +356,11 @@ Partial Public Class frmMain
 #End Region
 
     Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click
-        Process.Start(sFileName)
+        If File.Exists(sFileName) Then
+            Process.Start(sFileName)
+        Else
+            AlertMsg(sFileNotFound & vbNewLine & sFileName)
+        End If
     End Sub
 
     Private Function IsScanOk() As Boolean
