@@ -58,6 +58,7 @@ Partial Public Class frmMain
             .Parameters.AddWithValue("@Theme", gsAppTheme)
 
             .ExecuteNonQuery()
+            .Dispose()
         End With
     End Sub
 

@@ -413,6 +413,7 @@ Partial Public Class frmMain
                 .txtType.Text = fdv(FileDataGrid.CurrentRow.Index).Item("Type").ToString
                 .txtAdded.Text = fdv(FileDataGrid.CurrentRow.Index).Item("Added").ToString
                 .ShowDialog()
+                .Dispose()
             End With
         Else
             AlertMsg(sFileNotFound & vbNewLine & fdv(FileDataGrid.CurrentRow.Index).Item("Filename").ToString)
@@ -430,6 +431,7 @@ Partial Public Class frmMain
                 .txtType.Text = dv(DataGrid.CurrentRow.Index).Item("Type").ToString
                 .txtAdded.Text = dv(DataGrid.CurrentRow.Index).Item("Added").ToString
                 .ShowDialog()
+                .Dispose()
             End With
         Else
             AlertMsg(sFileNotFound & vbNewLine & CStr(dv(DataGrid.CurrentRow.Index).Item("Filename")))

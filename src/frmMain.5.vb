@@ -32,6 +32,8 @@ Partial Public Class frmMain
             ' rectangle.
             Dim headerBounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, dataGridView1.RowHeadersWidth, e.RowBounds.Height)
             e.Graphics.DrawString(rowIdx, f, SystemBrushes.ControlText, headerBounds, centerFormat)
+            f.Dispose()
+            centerFormat.Dispose()
         Catch
         End Try
 
@@ -59,6 +61,8 @@ Partial Public Class frmMain
             ' rectangle.
             Dim headerBounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, dataGridView1.RowHeadersWidth, e.RowBounds.Height)
             e.Graphics.DrawString(rowIdx, f, SystemBrushes.ControlText, headerBounds, centerFormat)
+            f.Dispose()
+            centerFormat.Dispose()
         Catch
         End Try
 
