@@ -47,7 +47,7 @@ Module Globals
         cmd = New SQLiteCommand
         cmd.Connection = cnl
         If bNew Then
-            ' Config gets its one row now, since _FormClosing updates it with no WHERE.
+            ' Config gets its one row now, since frmMain_FormClosing updates it with no WHERE.
             cmd.CommandText = "CREATE TABLE Documents (DocumentUID INTEGER PRIMARY KEY AUTOINCREMENT, Title TEXT, Filename TEXT, Type TEXT, Added DATETIME);" &
                               "CREATE TABLE KeyWords (DocumentUID INTEGER, Word TEXT);" &
                               "CREATE TABLE AutoFolders (FolderUID INTEGER PRIMARY KEY AUTOINCREMENT, FolderName TEXT, SubFolders INTEGER);" &
@@ -67,7 +67,7 @@ Module Globals
                     oMain.Bounds = New Rectangle(CInt(r("Left")), CInt(r("Top")), CInt(r("Width")), CInt(r("Height")))
                 End If
                 If CInt(r("WindowState")) = 2 Then oMain.WindowState = FormWindowState.Maximized
-                ' Set before the form loads, since _Load starts Timer1 when radStartUp is checked.
+                ' Set before the form loads, since frmMain_Load starts Timer1 when radStartUp is checked.
                 oMain.radStartUp.Checked = (CInt(r("AutoMode")) = 1)
                 oMain.radShutDown.Checked = Not oMain.radStartUp.Checked
             End If

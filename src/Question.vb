@@ -7,14 +7,14 @@ Public Class Question
     Public bCaution As Boolean
 
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYes.Click
+    Private Sub cmdYes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYes.Click
         ' Set before Close so the caller can read the answer after the balloon shuts.
         Me.bYes = True
 
         Me.Close()
     End Sub
 
-    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNo.Click
+    Private Sub cmdNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNo.Click
         Me.bYes = False
         Me.Close()
     End Sub

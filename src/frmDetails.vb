@@ -8,7 +8,7 @@ Public Class frmDetails
     ''' </summary>
     Public sFile As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim fInfo As New FileInfo(sFile)
 
         txtFileName.Text = Path.GetFileName(sFile)

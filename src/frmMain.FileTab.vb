@@ -306,7 +306,7 @@ Partial Public Class frmMain
                 sa = Split(sWords, " ")
                 For Each s As String In sa
                     If s.Length > 1 Then
-                        AddWordA(cmdSave, s.ToUpper, fdv(FileDataGrid.CurrentRow.Index).Item("DocumentUID").ToString)
+                        AddWord(cmdSave, s.ToUpper, fdv(FileDataGrid.CurrentRow.Index).Item("DocumentUID").ToString)
                     End If
                 Next
                 Saved()
@@ -320,7 +320,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub AddWordA(ByVal cmd As SQLiteCommand, ByVal sWord As String, ByVal iID As Integer)
+    Private Sub AddWord(ByVal cmd As SQLiteCommand, ByVal sWord As String, ByVal iID As Integer)
         If sWord.Trim <> "" Then
             sWord = Clean(sWord)
             Dim i As Integer
@@ -400,7 +400,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub cmdFileDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDetailsFile.Click
+    Private Sub cmdDetailsFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDetailsFile.Click
         Dim f As New frmDetails
         Dim s As String = fdv(FileDataGrid.CurrentRow.Index).Item("Filename").ToString
 
@@ -420,7 +420,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub cmdDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDetailsFind.Click
+    Private Sub cmdDetailsFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDetailsFind.Click
         Dim f As New frmDetails
         Dim sFile As String = dv(DataGrid.CurrentRow.Index).Item("Filename")
         If File.Exists(sFile) Then
@@ -446,9 +446,9 @@ Partial Public Class frmMain
         Return s & "|" & s
     End Function
 
-    Private Sub txtWord_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtKWord1.KeyUp
+    Private Sub txtKWord1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtKWord1.KeyUp
         If e.KeyCode = Keys.Enter Then
-            FindDocsFind(Nothing, Nothing)
+            cmdFind_Click(Nothing, Nothing)
             ' Marking the key handled stops the Enter key being processed further after the search
             ' runs.
             e.Handled = True
@@ -475,7 +475,7 @@ Partial Public Class frmMain
         Dim fi As FileInfo
         Dim sType, sWords As String
         Dim sa() As String
-        Dim sWordOrig As String
+        Dim sPath As String
         Dim DocumentID As Integer
         Dim iCount As Integer = 0
 
@@ -488,20 +488,20 @@ Partial Public Class frmMain
         ProgBar.Visible = True
         Bar1.Refresh()
         For Each fi In fa
-            sWordOrig = fi.FullName
-            sType = Path.GetExtension(sWordOrig).ToUpper.Replace(".", "")
+            sPath = fi.FullName
+            sType = Path.GetExtension(sPath).ToUpper.Replace(".", "")
             ' Title format: for C:\Docs\Tax\a.pdf, index 0 gives Tax\a.pdf, index 1 gives a.pdf
             ' and index 2 gives the full path.
             Select Case cboTitle.SelectedIndex
                 Case 0
-                    s = Path.GetDirectoryName(sWordOrig)
-                    s = s.Substring(s.LastIndexOf(Path.DirectorySeparatorChar) + 1) & "\" & Path.GetFileName(sWordOrig)
+                    s = Path.GetDirectoryName(sPath)
+                    s = s.Substring(s.LastIndexOf(Path.DirectorySeparatorChar) + 1) & "\" & Path.GetFileName(sPath)
                 Case 1
-                    s = Path.GetFileName(sWordOrig)
+                    s = Path.GetFileName(sPath)
                 Case 2
                     s = fi.FullName
             End Select
-            sWords = CleanFileName(sWordOrig)
+            sWords = CleanFileName(sPath)
             sa = Split(sWords, " ")
             Try
                 ' Files whose stored file name is already in the database are skipped and not
@@ -529,7 +529,7 @@ Partial Public Class frmMain
                     For Each s1 As String In sa
                         ' Only words longer than two characters after trimming become keywords.
                         If s1.Trim.Length > 2 Then
-                            AddWordA(cmdFile, s1.ToUpper, DocumentID)
+                            AddWord(cmdFile, s1.ToUpper, DocumentID)
                         End If
                     Next
                     iCount += 1
@@ -610,16 +610,16 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub txtKWord1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtKWord4.KeyUp, txtKWord3.KeyUp, txtKWord2.KeyUp
+    Private Sub txtKWords_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtKWord4.KeyUp, txtKWord3.KeyUp, txtKWord2.KeyUp
         If e.KeyCode = Keys.Enter Then
-            FindDocsFind(Nothing, Nothing)
+            cmdFind_Click(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtID_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtID.KeyUp
         If e.KeyCode = Keys.Enter Then
-            FindDocsFind(Nothing, Nothing)
+            cmdFind_Click(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub

@@ -158,7 +158,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub cmdNew_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
+    Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
         Try
             dgKeyWords.DataSource = Nothing
             dgKeyWords.DataSource = Nothing
@@ -188,7 +188,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub cmdLoadKeyWords_Click()
+    Private Sub LoadFindKeyWords()
         Dim da As SQLiteDataAdapter
         Dim ds As New DataSet
         Dim sSQL As String
@@ -218,7 +218,7 @@ Partial Public Class frmMain
             dgKeyWords.DataSource = Nothing
             cmdDeleteKeyWord.Enabled = False
             cmdAddKeyWord.Enabled = False
-            cmdLoadKeyWords_Click()
+            LoadFindKeyWords()
             ShowPreview(dv, DataGrid)
         Catch exp As Exception
         End Try
@@ -286,7 +286,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub AddKeyWord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddKeyWord.Click
+    Private Sub cmdAddKeyWord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddKeyWord.Click
         Dim sWord As String = Clean(txtNewWord.Text)
         Dim ID As Integer
         ' Tests the raw text, while the stored word is the cleaned form in sWord.
@@ -314,7 +314,7 @@ Partial Public Class frmMain
                 End With
                 txtNewWord.Text = ""
                 Saved()
-                cmdLoadKeyWords_Click()
+                LoadFindKeyWords()
             Else
                 Flash("Word already in list!", False, False, 800)
             End If
@@ -339,7 +339,7 @@ Partial Public Class frmMain
                 .CommandText = "delete from sqlite_sequence where name='Documents'"
                 .ExecuteNonQuery()
             End With
-            cmdNew_Click_1(Nothing, Nothing)
+            cmdNew_Click(Nothing, Nothing)
         End If
     End Sub
 
@@ -359,7 +359,7 @@ Partial Public Class frmMain
                         .Parameters.AddWithValue("@Word", dgKeyWords.CurrentCell.Value.ToString)
                         .ExecuteNonQuery()
                         Deleted()
-                        cmdLoadKeyWords_Click()
+                        LoadFindKeyWords()
                     End With
                 Catch exp As Exception
                     LogIt(exp, True)
@@ -373,7 +373,7 @@ Partial Public Class frmMain
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim x As Integer
         Dim sTitle As String
-        Dim sWorld() As String
+        Dim sWords() As String
         Dim cmd As SQLiteCommand
         If txtFindTitle.Text.Trim = "" Then Exit Sub
         Try
@@ -384,17 +384,17 @@ Partial Public Class frmMain
                 .CommandText = "UPDATE Documents SET Title=@Title WHERE DocumentUID=" & dv.Item(DataGrid.CurrentRow.Index)("DocumentUID").ToString
                 .Parameters.AddWithValue("@Title", txtFindTitle.Text)
                 .ExecuteNonQuery()
-                ' Clears the @Title binding so AddWordA gets the command with no leftover
+                ' Clears the @Title binding so AddWord gets the command with no leftover
                 ' parameters.
                 .Parameters.Clear()
             End With
             ' Backslashes count as word breaks. "Tax\Home Return" gives TAX, HOME and RETURN;
             ' one-letter words are skipped.
             sTitle = txtFindTitle.Text.Replace("\", " ")
-            sWorld = Split(sTitle, " ")
-            For x = 0 To sWorld.Length - 1
-                If sWorld(x).Length > 1 Then
-                    AddWordA(cmd, sWorld(x).ToUpper, CInt(dv.Item(DataGrid.CurrentRow.Index)("DocumentUID").ToString))
+            sWords = Split(sTitle, " ")
+            For x = 0 To sWords.Length - 1
+                If sWords(x).Length > 1 Then
+                    AddWord(cmd, sWords(x).ToUpper, CInt(dv.Item(DataGrid.CurrentRow.Index)("DocumentUID").ToString))
                 End If
             Next
             Saved()
@@ -473,23 +473,23 @@ Partial Public Class frmMain
                         .CommandText = "SELECT last_insert_rowid()"
                         iDoc = .ExecuteScalar
                     End With
-                    AddWordA(cmd, txtKeyWord1.Text, iDoc)
-                    AddWordA(cmd, txtKeyWord2.Text, iDoc)
-                    AddWordA(cmd, txtKeyWord3.Text, iDoc)
-                    AddWordA(cmd, txtKeyWord4.Text, iDoc)
+                    AddWord(cmd, txtKeyWord1.Text, iDoc)
+                    AddWord(cmd, txtKeyWord2.Text, iDoc)
+                    AddWord(cmd, txtKeyWord3.Text, iDoc)
+                    AddWord(cmd, txtKeyWord4.Text, iDoc)
                     ' Title and file-name words longer than two characters become uppercase
                     ' keywords, besides the four entered ones.
                     Dim sWords() As String = Split(txtTitle.Text, " ")
                     For Each sWord In sWords
                         If sWord.Trim.Length > 2 Then
-                            AddWordA(cmd, sWord.ToUpper, iDoc)
+                            AddWord(cmd, sWord.ToUpper, iDoc)
                         End If
                     Next
                     sFileTitle = CleanFileName(sFileName)
                     sWords = Split(sFileTitle, " ")
                     For Each sWord In sWords
                         If sWord.Trim.Length > 2 Then
-                            AddWordA(cmd, sWord.ToUpper, iDoc)
+                            AddWord(cmd, sWord.ToUpper, iDoc)
                         End If
                     Next
                     txtFileTitle.Text = ""
@@ -527,7 +527,7 @@ Partial Public Class frmMain
         Return sMsg.Length = 0
     End Function
 
-    Private Sub cmdOpenScan_Click(ByVal sender As Object, ByVal e As EventArgs) Handles txtFile.ButtonCustomClick
+    Private Sub txtFile_ButtonCustomClick(ByVal sender As Object, ByVal e As EventArgs) Handles txtFile.ButtonCustomClick
         Dim ofd As New OpenFileDialog
         If sLastFolder = "" Then
             ofd.InitialDirectory = sMyDocuments

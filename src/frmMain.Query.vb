@@ -8,7 +8,7 @@ Imports DevComponents.DotNetBar.Metro.ColorTables
 Partial Public Class frmMain
     Inherits DevComponents.DotNetBar.Metro.MetroForm
 
-    Private Sub _FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim cmd As New SQLiteCommand
         Dim Top As Integer = Me.Top
         Dim Left As Integer = Me.Left
@@ -62,7 +62,7 @@ Partial Public Class frmMain
         End With
     End Sub
 
-    Private Sub _Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim themes() As MetroColorGeneratorParameters = MetroColorGeneratorParameters.GetAllPredefinedThemes()
         Dim sCurTheme As String
 
@@ -143,7 +143,7 @@ Partial Public Class frmMain
         ChangeMetroThemeExecuted(itm, e)
     End Sub
 
-    Private Sub cmdBackUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBackup.ButtonCustom2Click
+    Private Sub txtBackup_ButtonCustom2Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBackup.ButtonCustom2Click
         Dim bSaved As Boolean = True
         Dim sDest As String
         Dim sSource As String = Application.StartupPath & "\ezFiler.db"
@@ -226,7 +226,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub FindDocsFind(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFind.Click
+    Private Sub cmdFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFind.Click
         ' The boxes are cleared first. A blank query therefore leaves only the ID to search by,
         ' while a query clears the ID and refills these boxes.
         txtKWord1.Text = ""
@@ -400,7 +400,7 @@ Partial Public Class frmMain
 
     Private Sub DoGoogle()
         Dim i As Integer
-        Dim newVB() As String
+        Dim sTerms() As String
         Dim sText As String = txtGoogle.Text.Trim
 
         ' In all three operator lists, index 0 is AND, 1 is OR and 2 is NOT. FindIT compares the
@@ -452,50 +452,50 @@ Partial Public Class frmMain
 
         ' Only the first four terms are used. Any further ones are split off but skipped by the
         ' loop.
-        newVB = Split(sText, ",")
+        sTerms = Split(sText, ",")
         ' The first term keeps its "+" or "-". FindIT strips "+" and turns a leading "-" into NOT
         ' IN.
-        txtKWord1.Text = newVB(0)
-        For i = 1 To newVB.Length - 1
+        txtKWord1.Text = sTerms(0)
+        For i = 1 To sTerms.Length - 1
             Select Case i
                 Case 1
-                    If newVB(i).Trim.Substring(0, 1) <> "+" And newVB(i).Trim.Substring(0, 1) <> "-" Then
+                    If sTerms(i).Trim.Substring(0, 1) <> "+" And sTerms(i).Trim.Substring(0, 1) <> "-" Then
                         AndOr1.SelectedIndex = 1
-                        txtKWord2.Text = newVB(i)
+                        txtKWord2.Text = sTerms(i)
                     Else
-                        If newVB(i).Trim.Substring(0, 1) = "+" Then
+                        If sTerms(i).Trim.Substring(0, 1) = "+" Then
                             AndOr1.SelectedIndex = 0
-                        ElseIf newVB(i).Trim.Substring(0, 1) = "-" Then
+                        ElseIf sTerms(i).Trim.Substring(0, 1) = "-" Then
                             AndOr1.SelectedIndex = 2
                         End If
                         ' The prefix is dropped here because the operator list now carries it.
-                        txtKWord2.Text = newVB(i).Substring(1)
+                        txtKWord2.Text = sTerms(i).Substring(1)
                     End If
 
                 Case 2
-                    If newVB(i).Trim.Substring(0, 1) <> "+" And newVB(i).Trim.Substring(0, 1) <> "-" Then
+                    If sTerms(i).Trim.Substring(0, 1) <> "+" And sTerms(i).Trim.Substring(0, 1) <> "-" Then
                         AndOr2.SelectedIndex = 1
-                        txtKWord3.Text = newVB(i)
+                        txtKWord3.Text = sTerms(i)
                     Else
-                        If newVB(i).Trim.Substring(0, 1) = "+" Then
+                        If sTerms(i).Trim.Substring(0, 1) = "+" Then
                             AndOr2.SelectedIndex = 0
-                        ElseIf newVB(i).Trim.Substring(0, 1) = "-" Then
+                        ElseIf sTerms(i).Trim.Substring(0, 1) = "-" Then
                             AndOr2.SelectedIndex = 2
                         End If
-                        txtKWord3.Text = newVB(i).Substring(1)
+                        txtKWord3.Text = sTerms(i).Substring(1)
                     End If
 
                 Case 3
-                    If newVB(i).Trim.Substring(0, 1) <> "+" And newVB(i).Trim.Substring(0, 1) <> "-" Then
+                    If sTerms(i).Trim.Substring(0, 1) <> "+" And sTerms(i).Trim.Substring(0, 1) <> "-" Then
                         AndOr3.SelectedIndex = 1
-                        txtKWord4.Text = newVB(i)
+                        txtKWord4.Text = sTerms(i)
                     Else
-                        If newVB(i).Trim.Substring(0, 1) = "+" Then
+                        If sTerms(i).Trim.Substring(0, 1) = "+" Then
                             AndOr3.SelectedIndex = 0
-                        ElseIf newVB(i).Trim.Substring(0, 1) = "-" Then
+                        ElseIf sTerms(i).Trim.Substring(0, 1) = "-" Then
                             AndOr3.SelectedIndex = 2
                         End If
-                        txtKWord4.Text = newVB(i).Substring(1)
+                        txtKWord4.Text = sTerms(i).Substring(1)
                     End If
             End Select
         Next

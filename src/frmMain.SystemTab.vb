@@ -19,7 +19,7 @@ Partial Public Class frmMain
             Dim dataGridView1 As DataGridView = CType(sender, DataGridView)
 
             ' The document ID of the row.
-            Dim rowIdx As String = CStr(dv(e.RowIndex)("DocumentUID"))
+            Dim sDocumentUID As String = CStr(dv(e.RowIndex)("DocumentUID"))
 
             ' Font and alignment information.
             Dim f As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point, 0)
@@ -31,7 +31,7 @@ Partial Public Class frmMain
             ' DrawString, including a centered layout
             ' rectangle.
             Dim headerBounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, dataGridView1.RowHeadersWidth, e.RowBounds.Height)
-            e.Graphics.DrawString(rowIdx, f, SystemBrushes.ControlText, headerBounds, centerFormat)
+            e.Graphics.DrawString(sDocumentUID, f, SystemBrushes.ControlText, headerBounds, centerFormat)
             f.Dispose()
             centerFormat.Dispose()
         Catch
@@ -43,12 +43,12 @@ Partial Public Class frmMain
     ''' Same header drawing as DataGrid_RowPostPaint, but reads DocumentUID from fdv for the file
     ''' grid.
     ''' </summary>
-    Private Sub FileGrid_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles FileDataGrid.RowPostPaint
+    Private Sub FileDataGrid_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles FileDataGrid.RowPostPaint
         Try
             Dim dataGridView1 As DataGridView = CType(sender, DataGridView)
 
             ' The document ID of the row.
-            Dim rowIdx As String = CStr(fdv(e.RowIndex)("DocumentUID"))
+            Dim sDocumentUID As String = CStr(fdv(e.RowIndex)("DocumentUID"))
 
             ' Font and alignment information.
             Dim f As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point, 0)
@@ -60,7 +60,7 @@ Partial Public Class frmMain
             ' DrawString, including a centered layout
             ' rectangle.
             Dim headerBounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, dataGridView1.RowHeadersWidth, e.RowBounds.Height)
-            e.Graphics.DrawString(rowIdx, f, SystemBrushes.ControlText, headerBounds, centerFormat)
+            e.Graphics.DrawString(sDocumentUID, f, SystemBrushes.ControlText, headerBounds, centerFormat)
             f.Dispose()
             centerFormat.Dispose()
         Catch
@@ -132,7 +132,7 @@ Partial Public Class frmMain
 
     Private Sub txtGoogle_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtGoogle.KeyUp
         If e.KeyCode = Keys.Enter Then
-            FindDocsFind(Nothing, Nothing)
+            cmdFind_Click(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub
@@ -262,7 +262,7 @@ Partial Public Class frmMain
                             For Each sFile In aFound
 
                                 If sFile.Trim.Length > 2 Then
-                                    AddWordA(cmd, sFile.ToUpper, iFileUID)
+                                    AddWord(cmd, sFile.ToUpper, iFileUID)
                                 End If
                             Next
 
@@ -325,7 +325,7 @@ Partial Public Class frmMain
     ''' Adds the chosen folder to AutoFolders unless the same path is already listed. The list
     ''' reloads even when the dialog is cancelled.
     ''' </summary>
-    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddFolder.Click
+    Private Sub cmdAddFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddFolder.Click
         Dim cmd As SQLiteCommand
         Dim i As Integer
 
@@ -432,42 +432,42 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub txtFindTitle_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFindTitle.KeyDown
+    Private Sub txtFindTitle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFindTitle.KeyDown
         If e.KeyCode = Keys.Enter Then
             cmdSave_Click(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtFileTitle_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFileTitle.KeyDown
+    Private Sub txtFileTitle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFileTitle.KeyDown
         If e.KeyCode = Keys.Enter Then
             cmdFileSave_Click(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtTitle_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTitle.KeyDown
+    Private Sub txtTitle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTitle.KeyDown
         If e.KeyCode = Keys.Enter Then
             FileIt(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtNewWord_KeyUP(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtNewWord.KeyDown
+    Private Sub txtNewWord_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtNewWord.KeyDown
         If e.KeyCode = Keys.Enter Then
-            AddKeyWord_Click(Nothing, Nothing)
+            cmdAddKeyWord_Click(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtNewFileWord_KeyUP(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFileNewKeyWord.KeyDown
+    Private Sub txtFileNewKeyWord_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFileNewKeyWord.KeyDown
         If e.KeyCode = Keys.Enter Then
             cmdFileAddKeyWord_Click(Nothing, Nothing)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtNewExt_KeyUP(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtNewExt.KeyDown
+    Private Sub txtNewExt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtNewExt.KeyDown
         If e.KeyCode = Keys.Enter Then
             cmdAddExt_Click(Nothing, Nothing)
             e.Handled = True
@@ -479,7 +479,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2.Enabled = False
-        cmdNew_Click_1(Nothing, Nothing)
+        cmdNew_Click(Nothing, Nothing)
         TC_SelectedTabChanged(Nothing, Nothing)
 
     End Sub
@@ -497,7 +497,7 @@ Partial Public Class frmMain
     ''' Jumps to the first row whose title contains the typed text, ignoring case. Empty text
     ''' matches the first row, since IndexOf of an empty string is 0.
     ''' </summary>
-    Private Sub txtFind_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFind.KeyUp
+    Private Sub txtFind_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFind.KeyUp
         Dim sFName As String = txtFind.Text.Trim.ToUpper
         Dim sRowF As String
         For i As Integer = 0 To DataGrid.RowCount - 1
@@ -515,7 +515,7 @@ Partial Public Class frmMain
         txtFind2.Text = ""
     End Sub
 
-    Private Sub txtFind2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFind2.KeyUp
+    Private Sub txtFind2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFind2.KeyUp
         Dim sFName As String = txtFind2.Text.Trim.ToUpper
         Dim sRowF As String
         Dim bFound As Boolean = False
@@ -611,7 +611,7 @@ Partial Public Class frmMain
 
     Private Sub cmdAddExt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddExt.Click
         Dim cmd As New SQLiteCommand
-        Dim cou As Integer
+        Dim iCount As Integer
         If txtNewExt.Text.Trim = "" Then Flash("No type entered!", False, False, 800) : Exit Sub
         With cmd
             .Connection = cnl
@@ -619,8 +619,8 @@ Partial Public Class frmMain
             .CommandText = "SELECT Count(*) FROM PreviewTypes WHERE Ext=@Ext"
             .Parameters.AddWithValue("@Ext", txtNewExt.Text.Trim)
         End With
-        cou = CInt(cmd.ExecuteScalar)
-        If cou = 0 Then
+        iCount = CInt(cmd.ExecuteScalar)
+        If iCount = 0 Then
             With cmd
                 .Connection = cnl
                 .CommandType = CommandType.Text
@@ -655,7 +655,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdScanPreview.Click
+    Private Sub cmdScanPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdScanPreview.Click
         If bScanPreview = True Then
             bScanPreview = False
             cmdScanPreview.Image = My.Resources.preview24.ToBitmap
