@@ -1,6 +1,5 @@
 Imports DevComponents.DotNetBar
 Public Class AutoUpdater
-    Dim bCancel As Boolean
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         oMain.bCancelAuto = True
     End Sub

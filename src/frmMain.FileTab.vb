@@ -5,13 +5,9 @@ Imports DevComponents.DotNetBar
 Partial Public Class frmMain
     Inherits DevComponents.DotNetBar.Metro.MetroForm
 
-    'Files UI
-    'Keywords
-
 #Region "FILES"
 
     Private Sub LoadFileDataGrid()
-        Dim di As Integer = FileDataGrid.Width - 4
         Try
             FileDataGrid.DataSource = Nothing
             FileDataGrid.Columns.Clear()

@@ -23,7 +23,6 @@ Partial Public Class frmMain
             If TC.SelectedTabIndex = 0 Then
                 DataGrid.DataSource = Nothing
                 dgKeyWords.DataSource = Nothing
-                dgKeyWords.DataSource = Nothing
                 txtMatches.Text = "0"
                 For Each ctl As Control In PanelFound.Controls
                     If TypeOf ctl Is ButtonX Then ctl.Enabled = False
@@ -33,7 +32,6 @@ Partial Public Class frmMain
                 Next
             Else
                 FileDataGrid.DataSource = Nothing
-                dgFileKeyWords.DataSource = Nothing
                 dgFileKeyWords.DataSource = Nothing
                 For Each ctl As Control In PanelFiled.Controls
                     If TypeOf ctl Is ButtonX Then ctl.Enabled = False
@@ -74,7 +72,6 @@ Partial Public Class frmMain
 
     Sub LoadDataGrid()
         Dim dgc As DataGridViewTextBoxColumn
-        Dim w As Integer = DataGrid.Width - 4
         Try
 
             DataGrid.Columns.Clear()
@@ -160,7 +157,6 @@ Partial Public Class frmMain
 
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
         Try
-            dgKeyWords.DataSource = Nothing
             dgKeyWords.DataSource = Nothing
             For Each ctl As Control In PanelFound.Controls
                 If TypeOf ctl Is ButtonX Then ctl.Enabled = False
@@ -444,7 +440,6 @@ Partial Public Class frmMain
 
     Private Sub FileIt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFileFile.Click
         Dim cmd As New SQLiteCommand
-        Dim dDate As String = MonthName(Month(Now), True).ToUpper
         Dim sWord As String
         Dim iDoc As Integer
         Dim sType As String = ""
@@ -516,11 +511,9 @@ Partial Public Class frmMain
     ''' </summary>
     Private Function IsOk() As Boolean
         Dim sMsg As String = ""
-        Dim sKeyWords As String
         If txtTitle.Text.Trim = "" Then
             sMsg &= "No Title/Description!" & vbCrLf
         End If
-        sKeyWords = txtKeyWord1.Text & txtKeyWord2.Text & txtKeyWord3.Text & txtKeyWord4.Text
 
         If sMsg.Length > 0 Then InfoBox(sMsg)
 

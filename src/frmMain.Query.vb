@@ -64,22 +64,16 @@ Partial Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim themes() As MetroColorGeneratorParameters = MetroColorGeneratorParameters.GetAllPredefinedThemes()
-        Dim sCurTheme As String
 
-        sCurTheme = gsAppTheme
         TC.SelectedTab = tabFind
 
         Try
             For Each theme As MetroColorGeneratorParameters In themes
-                Dim itm As ButtonItem = New ButtonItem(theme.ThemeName, theme.ThemeName)
-                itm.CommandParameter = theme
                 cboThemes.Items.Add(theme.ThemeName)
-                If theme.ThemeName = sCurTheme Then
-                End If
             Next
             ' FindString does a case-insensitive prefix match and returns -1 when nothing matches,
             ' which leaves no theme selected.
-            cboThemes.SelectedIndex = (cboThemes.FindString(sCurTheme))
+            cboThemes.SelectedIndex = cboThemes.FindString(gsAppTheme)
         Catch ex As Exception
 
         End Try

@@ -518,7 +518,6 @@ Partial Public Class frmMain
     Private Sub txtFind2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFind2.KeyUp
         Dim sFName As String = txtFind2.Text.Trim.ToUpper
         Dim sRowF As String
-        Dim bFound As Boolean = False
         For i As Integer = 0 To FileDataGrid.RowCount - 1
             sRowF = fdv(i)("Title").ToString.ToUpper
             If sRowF.IndexOf(sFName) <> -1 Then
