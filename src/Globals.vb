@@ -66,7 +66,7 @@ Module Globals
                 If Not IsDBNull(r("Width")) Then
                     oMain.Bounds = New Rectangle(CInt(r("Left")), CInt(r("Top")), CInt(r("Width")), CInt(r("Height")))
                 End If
-                If CInt(r("WindowState")) = 2 Then oMain.WindowState = FormWindowState.Maximized
+                If CInt(r("WindowState")) = FormWindowState.Maximized Then oMain.WindowState = FormWindowState.Maximized
                 ' Set before the form loads, since frmMain_Load starts Timer1 when radStartUp is checked.
                 oMain.radStartUp.Checked = (CInt(r("AutoMode")) = 1)
                 oMain.radShutDown.Checked = Not oMain.radStartUp.Checked
@@ -171,7 +171,7 @@ Module Globals
     ''' The Filename as stored and as IsDupe compares it: wrapped in double quotes when bQuote.
     ''' </summary>
     Public Function FixFileName(ByVal sFile As String, ByVal bQuote As Boolean) As String
-        If bQuote Then Return Chr(34) & sFile & Chr(34)
+        If bQuote Then Return ControlChars.Quote & sFile & ControlChars.Quote
         Return sFile
     End Function
 

@@ -456,7 +456,7 @@ Partial Public Class frmMain
                         .CommandType = CommandType.Text
                         .CommandText = "Insert Into Documents (Title, Filename,Type,Added) Values (?, ?,?,?)"
                         ' The title is stored wrapped in double quotes.
-                        .Parameters.AddWithValue("Title", Chr(34) & txtTitle.Text & Chr(34))
+                        .Parameters.AddWithValue("Title", ControlChars.Quote & txtTitle.Text & ControlChars.Quote)
                         .Parameters.AddWithValue("Filename", FixFileName(sFileName, True))
                         .Parameters.AddWithValue("Type", sType)
                         .Parameters.AddWithValue("Added", Now)

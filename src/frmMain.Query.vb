@@ -35,12 +35,11 @@ Partial Public Class frmMain
         End If
 
 
-        ' 2 and 0 match FormWindowState Maximized and Normal. A minimised window is saved as
-        ' normal.
+        ' A minimised window is saved as normal.
         If Me.WindowState = FormWindowState.Maximized Then
-            WindowState = 2 'maximized
+            WindowState = FormWindowState.Maximized
         Else
-            WindowState = 0 'normal
+            WindowState = FormWindowState.Normal
         End If
 
         With cmd
