@@ -302,7 +302,7 @@ Partial Public Class frmMain
                 sa = Split(sWords, " ")
                 For Each s As String In sa
                     If s.Length > 1 Then
-                        AddWord(cmdSave, s.ToUpper, fdv(FileDataGrid.CurrentRow.Index).Item("DocumentUID").ToString)
+                        AddWord(cmdSave, s.ToUpper, fdv(FileDataGrid.CurrentRow.Index).Item("DocumentUID"))
                     End If
                 Next
                 Saved()

@@ -390,7 +390,7 @@ Partial Public Class frmMain
             sWords = Split(sTitle, " ")
             For x = 0 To sWords.Length - 1
                 If sWords(x).Length > 1 Then
-                    AddWord(cmd, sWords(x).ToUpper, CInt(dv.Item(DataGrid.CurrentRow.Index)("DocumentUID").ToString))
+                    AddWord(cmd, sWords(x).ToUpper, CInt(dv.Item(DataGrid.CurrentRow.Index)("DocumentUID")))
                 End If
             Next
             Saved()
